@@ -1,0 +1,62 @@
+Partial Class SensorForm
+    Inherits System.Windows.Forms.Form
+#Region " Windows Form Designer generated code "
+    Friend WithEvents LblSensor19 As System.Windows.Forms.Label
+    Friend WithEvents RdbSensor18 As System.Windows.Forms.RadioButton
+    Friend WithEvents LblSensor18 As System.Windows.Forms.Label
+    Friend WithEvents GrpBoxOthers As System.Windows.Forms.GroupBox
+    Friend WithEvents RdbSensor53 As System.Windows.Forms.RadioButton
+    Friend WithEvents LblSensor53 As System.Windows.Forms.Label
+    Friend WithEvents TimerSensors As System.Windows.Forms.Timer
+    Friend WithEvents BtnStopSensors As System.Windows.Forms.Button
+    Friend WithEvents TbpCommands As System.Windows.Forms.TabPage
+    Friend WithEvents BtnGetParametes As System.Windows.Forms.Button
+    Friend WithEvents BtnInfillOut As System.Windows.Forms.Button
+    Friend WithEvents BtnInfillIn As System.Windows.Forms.Button
+    Friend WithEvents LblConnection As System.Windows.Forms.Label
+    Friend WithEvents LblStatus As System.Windows.Forms.Label
+    Friend WithEvents BtnResetDrum As System.Windows.Forms.Button
+    Friend WithEvents TxtPunch As System.Windows.Forms.TextBox
+    Friend WithEvents BtnPunch As System.Windows.Forms.Button
+    Friend WithEvents TxtInfillStep As System.Windows.Forms.TextBox
+    Friend WithEvents BtnReadInfillStep As System.Windows.Forms.Button
+    Friend WithEvents BtnDrumMotorStop As System.Windows.Forms.Button
+    Friend WithEvents BtnDrumMotorRewind As System.Windows.Forms.Button
+    Friend WithEvents BtnDrumMotorForward As System.Windows.Forms.Button
+    Friend WithEvents BtnTipperResOff As System.Windows.Forms.Button
+    Friend WithEvents BtnTipperResOn As System.Windows.Forms.Button
+    Friend WithEvents TxtTipperTemp As System.Windows.Forms.TextBox
+    Friend WithEvents BtnGetTipperTemp As System.Windows.Forms.Button
+    Friend WithEvents BtnTipperPadDown As System.Windows.Forms.Button
+    Friend WithEvents BtnTipperPadUp As System.Windows.Forms.Button
+    Friend WithEvents BtnEmbCloseCon As System.Windows.Forms.Button
+    Friend WithEvents BtnEmbOpenCon As System.Windows.Forms.Button
+    Friend WithEvents BtnTipCloseCon As System.Windows.Forms.Button
+    Friend WithEvents BtnTipOpenCon As System.Windows.Forms.Button
+    Friend WithEvents BtnCarroCloseCon As System.Windows.Forms.Button
+    Friend WithEvents BtnCarroOpenCon As System.Windows.Forms.Button
+    Friend WithEvents BtnSensCloseCon As System.Windows.Forms.Button
+    Friend WithEvents BtnSensOpenCon As System.Windows.Forms.Button
+    Friend WithEvents TxtFeederPhotoCalib As System.Windows.Forms.TextBox
+    Friend WithEvents BtnFeederPhotoCalib As System.Windows.Forms.Button
+    Friend WithEvents TxtFeederReadParam As System.Windows.Forms.TextBox
+    Friend WithEvents BtnFeederReadParam As System.Windows.Forms.Button
+    Friend WithEvents TxtFeederEject As System.Windows.Forms.TextBox
+    Friend WithEvents BtnFeederEject As System.Windows.Forms.Button
+    Friend WithEvents BtnFeederNumbers As System.Windows.Forms.Button
+    Friend WithEvents BtnCarroLineUp As System.Windows.Forms.Button
+    Friend WithEvents BtnCarroLiftUp As System.Windows.Forms.Button
+    Friend WithEvents BtnCarroLiftDown As System.Windows.Forms.Button
+    Friend WithEvents BtnCarroAlignedToY As System.Windows.Forms.Button
+    Friend WithEvents BtnCarroAlignedToX As System.Windows.Forms.Button
+    Friend WithEvents BtnCarroStopMotor As System.Windows.Forms.Button
+    Friend WithEvents BtnCarroUnLoadCard As System.Windows.Forms.Button
+    Friend WithEvents BtnCarroLoadCard As System.Windows.Forms.Button
+    Friend WithEvents BtnCarroCycleInY As System.Windows.Forms.Button
+    Friend WithEvents BtnCarroCycleInX As System.Windows.Forms.Button
+    Friend WithEvents BtnCarroStopCycle As System.Windows.Forms.Button
+    Friend WithEvents BtnEM_ResetDrum As System.Windows.Forms.Button
+    Friend WithEvents LblEM_ResetDrum As System.Windows.Forms.Label
+    Friend WithEvents NuD_EM_ChangeOffset As System.Windows.Forms.NumericUpDown
+#End Region
+End Class

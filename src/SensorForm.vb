@@ -1,0 +1,190 @@
+Imports System.Threading
+Imports VelbeNix.Telephony.Mps.LibSerial.IxsaLin
+
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class SensorForm
+    Inherits System.Windows.Forms.Form
+
+    'Richiesto da Progettazione Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents BtnCR_AutoCalibXYaxis As System.Windows.Forms.Button
+    Friend WithEvents BtnCREM_XhomeXend As System.Windows.Forms.Button
+    Friend WithEvents BtnCREM_GetXhomeXend As System.Windows.Forms.Button
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents BtnCREM_EmbossDrum As System.Windows.Forms.Button
+    Friend WithEvents RdbFeederCoverOpen As System.Windows.Forms.RadioButton
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents LblSensor51 As System.Windows.Forms.Label
+    Friend WithEvents RdbSensor51 As System.Windows.Forms.RadioButton
+    Friend WithEvents RdbSensor50 As System.Windows.Forms.RadioButton
+    Friend WithEvents LblSensor50 As System.Windows.Forms.Label
+    Friend WithEvents RdbSensor46 As System.Windows.Forms.RadioButton
+    Friend WithEvents LblSensor46 As System.Windows.Forms.Label
+    Friend WithEvents RdbSensor47 As System.Windows.Forms.RadioButton
+    Friend WithEvents LblSensor47 As System.Windows.Forms.Label
+    Friend WithEvents RdbSensor49 As System.Windows.Forms.RadioButton
+    Friend WithEvents LblSensor49 As System.Windows.Forms.Label
+    Friend WithEvents RdbSensor48 As System.Windows.Forms.RadioButton
+    Friend WithEvents LblSensor48 As System.Windows.Forms.Label
+    Friend WithEvents TbpCleaning As System.Windows.Forms.TabPage
+    Friend WithEvents GrpBoxFeedersCleaning As System.Windows.Forms.GroupBox
+    Friend WithEvents Btn_CL_CleanFeeder As System.Windows.Forms.Button
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents NuD_CL_Feeders As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GrpBoxEspressoCleaning As System.Windows.Forms.GroupBox
+    Friend WithEvents BtnCleaningOpenCon As System.Windows.Forms.Button
+    Friend WithEvents BtnCleaningCloseCon As System.Windows.Forms.Button
+    Friend WithEvents Btn_CL_ThermoAdvancedClean As System.Windows.Forms.Button
+    Friend WithEvents Btn_CL_ThermoBasicClean As System.Windows.Forms.Button
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    ''' <summary>
+    ''' These indicators share one container, so the AutoCheck rule noted at GrpBoxSensors applies
+    ''' here as well.
+    ''' </summary>
+    Friend WithEvents RdbSensF1OutbinFull As System.Windows.Forms.RadioButton
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents RdbSensF1NearEnd As System.Windows.Forms.RadioButton
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents RdbSensF1CardPathInput As System.Windows.Forms.RadioButton
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents RdbSensF1Empty As System.Windows.Forms.RadioButton
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents GrpBoxSensPrinter As System.Windows.Forms.GroupBox
+    ''' <summary>
+    ''' The printer group pairs several radio indicators with text boxes, so a reading can show both
+    ''' an on/off state and a value.
+    ''' </summary>
+    Friend WithEvents TxtSensSynchro As System.Windows.Forms.TextBox
+    Friend WithEvents RdbSensSynchro As System.Windows.Forms.RadioButton
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents RdbSensPrintHeadDown As System.Windows.Forms.RadioButton
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents RdbSensRibbonFlag As System.Windows.Forms.RadioButton
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents RdbSensFlipAngle As System.Windows.Forms.RadioButton
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents RdbSensFlipCard As System.Windows.Forms.RadioButton
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents RdbSensSmart As System.Windows.Forms.RadioButton
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents TxtSensPrintHeadVolt As System.Windows.Forms.TextBox
+    Friend WithEvents LblSensPrintHeadVolt As System.Windows.Forms.Label
+    Friend WithEvents TxtSensPrintHeadTemp As System.Windows.Forms.TextBox
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents TxtSensRibbonBlue As System.Windows.Forms.TextBox
+    Friend WithEvents RdbSensRibbonBlue As System.Windows.Forms.RadioButton
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents TxtSensRibbonYellow As System.Windows.Forms.TextBox
+    Friend WithEvents RdbSensRibbonYellow As System.Windows.Forms.RadioButton
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents TxtSensMagnetic As System.Windows.Forms.TextBox
+    Friend WithEvents RdbSensMagnetic As System.Windows.Forms.RadioButton
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents TxtSensInsertMF As System.Windows.Forms.TextBox
+    Friend WithEvents RdbSensInsertMF As System.Windows.Forms.RadioButton
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents TxtSensOutBin As System.Windows.Forms.TextBox
+    Friend WithEvents RdbSensOutBin As System.Windows.Forms.RadioButton
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents TxtSensCardOut As System.Windows.Forms.TextBox
+    Friend WithEvents RdbSensCardOut As System.Windows.Forms.RadioButton
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents RdbSensPrintCoverOpen As System.Windows.Forms.RadioButton
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+
+    ''' <summary>
+    ''' 6 is the ASCII ACK control code. It is a Byte, so comparisons against single received bytes
+    ''' need no conversion.
+    ''' </summary>
+    Private Const ACK As Byte = &H6
+    ''' <summary>
+    ''' A Const is fixed when the program is built. Pointing the tool at another port means changing
+    ''' this value and rebuilding.
+    ''' </summary>
+    Const ComPort As String = "COM36"
+
+    ''' <summary>
+    ''' Stays Nothing until assigned, so string calls on it before that throw
+    ''' NullReferenceException.
+    ''' </summary>
+    Private MpmFile As String
+    ''' <summary>
+    ''' A Color structure defaults to Color.Empty. Until these three are assigned, painting an
+    ''' indicator with them shows no distinct colour.
+    ''' </summary>
+    Private ColorTrue As Color
+    Private ColorFalse As Color
+    Private ColorError As Color
+
+    ''' <summary>
+    ''' At class level, Dim is Private. The field is Nothing until an instance is assigned, and any
+    ''' call through it before then throws NullReferenceException.
+    ''' </summary>
+    Dim _S3500 As S3500TEC
+
+    ''' <summary>
+    ''' Starts as False for each new form.
+    ''' </summary>
+    Private ConnOpened As Boolean
+    ''' <summary>
+    ''' Also starts as False, so a timer loop that checks it keeps running until something sets it.
+    ''' </summary>
+    Private StopTimer As Boolean
+    ''' <summary>
+    ''' Dim makes these Private. The Integers start at 0 and the string starts as Nothing.
+    ''' </summary>
+    Dim answer As String
+    Dim TempTick As Integer
+    Dim TempTimeout As Integer
+    Dim TempReg As Integer
+
+    ''' <summary>
+    ''' Nothing until assigned. Treat it as possibly unset wherever it is read.
+    ''' </summary>
+    Private MachineIp As String
+
+    'Timer di attesa risposta da macchina
+    Friend Shared WithEvents DCPTimer As System.Windows.Forms.Timer
+    ''' <summary>
+    ''' Shared, like DCPTimer above, so every open SensorForm reads and writes the same flag and the
+    ''' same timer. A wait started from one form can be ended or observed by another.
+    ''' </summary>
+    Shared TimeElapsed As Boolean
+
+    ''' <summary>
+    ''' Nothing until assigned, like the other String fields.
+    ''' </summary>
+    Private ModuleIdentifier As String
+
+#Region "Variabili per comunicazione L2"
+
+    'Gestione comunicazione con l2
+    Private L2P As DeviceLink
+    ''' <summary>
+    ''' A structure field nested in DeviceLink. Being a value type, assigning it to another variable
+    ''' copies it, so changes to the copy do not reach this field.
+    ''' </summary>
+    Private L2Msg As DeviceLink.MSG
+
+    'Indice contatore invio comandi L2
+    Private ProgCnt As Byte
+
+    'Gestione buffer di lettura (array di byte)
+    Private ReadBuffer() As Byte
+
+    'Gestione numero byte letti
+    Private BytesReaded As Integer
+
+    'Gestione ultimo comando inviato
+    Private LastCmd As String
+
+    'Gestione Timeout per la ricezione
+    Private StartTime As Date
+
+#End Region
+
+End Class
