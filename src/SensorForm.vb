@@ -187,4 +187,50 @@ Partial Public Class SensorForm
 
 #End Region
 
+#Region "Connection"
+
+    Private Sub SensorForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        _S3500 = New S3500TEC
+        ColorTrue = Color.LimeGreen
+        ColorFalse = Color.LightGray
+        ColorError = Color.Red
+    End Sub
+
+    Private Sub BtnOpenCon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEmbOpenCon.Click, BtnTipOpenCon.Click, BtnFeeOpenCon.Click, BtnSensOpenCon.Click, BtnCarroOpenCon.Click, BtnCarEmbosOpenCon.Click, BtnCommandOpenCon.Click, BtnCleaningOpenCon.Click
+        Dim folder As String = My.Application.Info.DirectoryPath
+        Dim version As String = ""
+        If _S3500.SetLogFileName(IO.Path.Combine(folder, "S3500TEC.log")) AndAlso _
+           _S3500.SetConfiguration(IO.Path.Combine(folder, "S3500TEC.xml")) AndAlso _S3500.ConnOpen() Then
+            ConnOpened = True
+            LblConnection.Text = "CONNECTION: OPEN"
+            _S3500.GetDLLVersion(version)
+            LblStatus.Text = "STATUS: DLL " & version
+        Else
+            ShowError("OPEN CONNECTION")
+        End If
+    End Sub
+
+    Private Sub BtnCloseCon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEmbCloseCon.Click, BtnTipCloseCon.Click, BtnFeeCloseCon.Click, BtnSensCloseCon.Click, BtnCarroCloseCon.Click, BtnCarEmbossCloseCon.Click, BtnCommandCloseCon.Click, BtnCleaningCloseCon.Click
+        If _S3500.ConnClose() Then LblStatus.Text = "STATUS: CONNECTION CLOSED" Else ShowError("CLOSE CONNECTION")
+        ConnOpened = False
+        LblConnection.Text = "CONNECTION: CLOSED"
+    End Sub
+
+    'Shows the driver's last error
+    Private Sub ShowError(ByVal what As String)
+        LblStatus.Text = "STATUS: " & what & " failed: " & _S3500.LastError.Code & " " & _S3500.LastError.Msg
+    End Sub
+
+    'Sends a command; answer = echoed command character, status, data
+    Private Function SendCommand(ByVal command As String) As Boolean
+        If _S3500.ExecuteCommand(command, answer) Then
+            LblStatus.Text = "STATUS: " & command & " " & Mid(answer, 3)
+            Return (True)
+        End If
+        ShowError(command)
+        Return (False)
+    End Function
+
+#End Region
+
 End Class

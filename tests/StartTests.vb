@@ -1,9 +1,6 @@
 Imports System.Reflection
 Imports Microsoft.VisualBasic.ApplicationServices
 
-' Forms share one display; the tests run one at a time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Public Class StartTests
 
     <Fact>

@@ -1,0 +1,39 @@
+Imports System.IO
+Imports System.Reflection
+
+' Test helpers: the form as a user works it, and a second driver wrapper on the same simulated machine.
+Friend Module Machine
+
+    Friend ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
+
+    ' A driver wrapper with the connection open and the machine back at its start values.
+    Friend Function OpenDriver() As S3500TEC
+        Dim driver As New S3500TEC
+        Dim ans As String = ""
+        Assert.True(driver.SetConfiguration(Path.Combine(Folder, "S3500TEC.xml")) AndAlso driver.ConnOpen())
+        Assert.True(driver.ExecuteCommand("~", ans))
+        Return driver
+    End Function
+
+    ' The form, shown, so that its Load has run.
+    Friend Function NewForm() As SensorForm
+        Dim form As New SensorForm
+        form.Show()
+        Return form
+    End Function
+
+    ' The form after OPEN CONNECTION, on a machine at its start values.
+    Friend Function OpenForm() As SensorForm
+        OpenDriver()
+        Dim form As SensorForm = NewForm()
+        Click(form.BtnEmbOpenCon)
+        Assert.Equal("CONNECTION: OPEN", form.LblConnection.Text)
+        Return form
+    End Function
+
+    ' Raises the button's Click, as a mouse click does, whichever tab it is on.
+    Friend Sub Click(ByVal button As Button)
+        GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(button, New Object() {EventArgs.Empty})
+    End Sub
+
+End Module
