@@ -33,7 +33,7 @@ Partial Public Class SensorForm
         Me.RdbFeederCoverOpen.Size = New System.Drawing.Size(20, 20)
         Me.RdbFeederCoverOpen.TabIndex = 49
         Me.RdbFeederCoverOpen.TabStop = True
-        Me.RdbFeederCoverOpen.Tag = "27"
+        Me.RdbFeederCoverOpen.Tag = "46"
         Me.RdbFeederCoverOpen.UseVisualStyleBackColor = True
         '
         'Label22

@@ -233,4 +233,95 @@ Partial Public Class SensorForm
 
 #End Region
 
+#Region "Sensors"
+
+    Private Sub BtnReadSensors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnReadSensors.Click
+        If ChkBoxReadContinuosly.Checked Then
+            Dim interval As Integer
+            If Not Integer.TryParse(TxtSRTime.Text, interval) OrElse interval <= 0 Then
+                LblStatus.Text = "STATUS: the refresh time must be a whole number of ms above 0"
+                Return
+            End If
+            StopTimer = False
+            TimerSensors.Interval = interval
+            BtnReadSensors.Enabled = False
+            BtnStopSensors.Enabled = True
+            TimerSensors.Start()
+        End If
+        ReadSensors()
+    End Sub
+
+    Private Sub TimerSensors_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerSensors.Tick
+        If StopTimer Then
+            TimerSensors.Stop()
+        Else
+            ReadSensors()
+        End If
+    End Sub
+
+    Private Sub BtnStopSensors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStopSensors.Click
+        StopTimer = True
+        TimerSensors.Stop()
+        BtnReadSensors.Enabled = True
+        BtnStopSensors.Enabled = False
+    End Sub
+
+    Private Sub BtnFD_SensorRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFD_SensorRead.Click
+        If ReadMachineSensors(GrpBoxFeederSensors) Then LblStatus.Text = "STATUS: FEEDER SENSORS READ"
+    End Sub
+
+    'The machine's sensors, then the printing module's
+    Private Sub ReadSensors()
+        Dim machineOk As Boolean = ReadMachineSensors(GrpBoxSensors)
+        Dim radios() As RadioButton = {RdbSensSmart, RdbSensFlipCard, RdbSensFlipAngle, RdbSensRibbonFlag, RdbSensPrintHeadDown, RdbSensSynchro, RdbSensCardOut, RdbSensOutBin, RdbSensInsertMF, RdbSensMagnetic, RdbSensRibbonYellow, RdbSensRibbonBlue, RdbSensPrintCoverOpen, Nothing, Nothing}
+        Dim boxes() As TextBox = {Nothing, Nothing, Nothing, Nothing, Nothing, TxtSensSynchro, TxtSensCardOut, TxtSensOutBin, TxtSensInsertMF, TxtSensMagnetic, TxtSensRibbonYellow, TxtSensRibbonBlue, Nothing, TxtSensPrintHeadTemp, TxtSensPrintHeadVolt}
+        Dim ok As Boolean = _S3500.ExecuteThermoCommand(Chr(S3500TEC.CMD.getSensors), answer)
+        Dim fields() As String = answer.Split(","c)
+        If Not ok Or fields.Length <> radios.Length Then
+            If machineOk Then LblStatus.Text = "STATUS: PRINTING MODULE failed: " & answer
+            fields = New String(radios.Length - 1) {}
+        ElseIf machineOk Then
+            LblStatus.Text = "STATUS: SENSORS READ"
+        End If
+        For i As Integer = 0 To radios.Length - 1
+            Dim value As Integer
+            Dim valid As Boolean = Integer.TryParse(fields(i), value)
+            If boxes(i) IsNot Nothing Then boxes(i).Text = fields(i)
+            If radios(i) IsNot Nothing Then
+                radios(i).Checked = valid And value <> 0
+                radios(i).BackColor = If(Not valid, ColorError, If(value <> 0, ColorTrue, ColorFalse))
+            End If
+        Next
+    End Sub
+
+    'GetSensors answers two spaces, then one character per sensor: sensor N is answer.Chars(N + 1)
+    Private Function ReadMachineSensors(ByVal group As Control) As Boolean
+        Dim ok As Boolean = (_S3500.GetSensors(answer) = 0)
+        If Not ok Then ShowError("READ SENSORS")
+        ShowSensors(group, ok)
+        Return (ok)
+    End Function
+
+    'Every RadioButton under parent whose Tag is a sensor number shows that sensor
+    Private Sub ShowSensors(ByVal parent As Control, ByVal ok As Boolean)
+        For Each ctl As Control In parent.Controls
+            Dim sensor As Integer
+            If TypeOf ctl Is RadioButton AndAlso Integer.TryParse(CStr(ctl.Tag), sensor) Then
+                Dim value As Char = If(ok And sensor + 1 < answer.Length, answer.Chars(sensor + 1), "?"c)
+                CType(ctl, RadioButton).Checked = (value = "1"c)
+                Select Case value
+                    Case "1"c
+                        ctl.BackColor = ColorTrue
+                    Case "0"c
+                        ctl.BackColor = ColorFalse
+                    Case Else
+                        ctl.BackColor = ColorError
+                End Select
+            End If
+            ShowSensors(ctl, ok)
+        Next
+    End Sub
+
+#End Region
+
 End Class

@@ -36,4 +36,19 @@ Friend Module Machine
         GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(button, New Object() {EventArgs.Empty})
     End Sub
 
+    ' Runs the form's message loop, so its timers tick, until done() or the time is up.
+    Friend Function WaitFor(ByVal done As Func(Of Boolean), Optional ByVal ms As Integer = 3000) As Boolean
+        Dim watch As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+        While Not done() And watch.ElapsedMilliseconds < ms
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Return done()
+    End Function
+
+    ' One of the form's indicator colours (ColorTrue, ColorFalse, ColorError).
+    Friend Function FormColor(ByVal form As SensorForm, ByVal name As String) As Color
+        Return CType(GetType(SensorForm).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), Color)
+    End Function
+
 End Module
