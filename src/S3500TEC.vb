@@ -119,6 +119,7 @@ Public Class S3500TEC
 		Public Const TipperResistanceOn As String = "DTR1"
 		Public Const TipperPadUp As String = "DTP0"
 		Public Const TipperPadDown As String = "DTP1"
+		Public Const TipperReadTemp As String = "DTT"
 		Public Const FeederPhotoCalib As String = "DFC"
 		Public Const FeederReadPhoto As String = "DFR"
 		Public Const FeederEjectCard As String = "DFE"

@@ -231,6 +231,27 @@ Partial Public Class SensorForm
         Return (False)
     End Function
 
+    'A NumericUpDown's value as fixed-width digits, as many as its Maximum has
+    Private Function Digits(ByVal nud As NumericUpDown) As String
+        Return (Digits(nud, CInt(nud.Value)))
+    End Function
+
+    Private Function Digits(ByVal nud As NumericUpDown, ByVal value As Integer) As String
+        Return (value.ToString.PadLeft(CInt(nud.Maximum).ToString.Length, "0"c))
+    End Function
+
+    'Sends the commands in order, stops at the first failure and says how far it got
+    Private Function RunSequence(ByVal name As String, ByVal commands As List(Of String)) As Boolean
+        For i As Integer = 0 To commands.Count - 1
+            If Not SendCommand(commands(i)) Then
+                LblStatus.Text = "STATUS: " & name & " stopped at step " & (i + 1) & " of " & commands.Count & " (" & commands(i) & "): " & _S3500.LastError.Code & " " & _S3500.LastError.Msg
+                Return (False)
+            End If
+        Next
+        LblStatus.Text = "STATUS: " & name & " done, " & commands.Count & " of " & commands.Count & " steps"
+        Return (True)
+    End Function
+
 #End Region
 
 #Region "Sensors"
@@ -320,6 +341,144 @@ Partial Public Class SensorForm
             End If
             ShowSensors(ctl, ok)
         Next
+    End Sub
+
+#End Region
+
+#Region "Embosser"
+
+    Private Sub BtnResetDrum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnResetDrum.Click, BtnEM_ResetDrum.Click
+        If SendCommand(S3500TEC.DCMD.ResetDrum) Then LblEM_ResetDrum.Text = Mid(answer, 3)
+    End Sub
+
+    Private Sub BtnEM_ChangeOffset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEM_ChangeOffset.Click
+        SendCommand(S3500TEC.DCMD.ResetDrum & Digits(NuD_EM_ChangeOffset))
+    End Sub
+
+    Private Sub BtnEM_Punch0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEM_Punch0.Click
+        SendCommand(S3500TEC.DCMD.PunchOneShot)
+    End Sub
+
+    Private Sub BtnEM_Punch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEM_Punch.Click
+        SendCommand(S3500TEC.DCMD.PunchOneShot & Digits(Num_EM_Punch))
+    End Sub
+
+    Private Sub BtnPunch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPunch.Click
+        SendCommand(S3500TEC.DCMD.PunchOneShot & TxtPunch.Text)
+    End Sub
+
+    Private Sub BtnDrumMotorForward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDrumMotorForward.Click, BtnEM_DrumMotorForward.Click
+        SendCommand(S3500TEC.DCMD.TestMotorDrumFW)
+    End Sub
+
+    Private Sub BtnDrumMotorRewind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDrumMotorRewind.Click
+        SendCommand(S3500TEC.DCMD.TestMotorDrumRW)
+    End Sub
+
+    Private Sub BtnDrumMotorStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDrumMotorStop.Click
+        SendCommand(S3500TEC.DCMD.TestMotorDrumStop)
+    End Sub
+
+    Private Sub BtnInfillOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnInfillOut.Click, BtnEM_InfillOut.Click
+        SendCommand(S3500TEC.DCMD.InfillRearOut)
+    End Sub
+
+    Private Sub BtnInfillIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnInfillIn.Click, BtnEM_InfillIn.Click
+        SendCommand(S3500TEC.DCMD.InfillRearIn)
+    End Sub
+
+    Private Sub BtnInfillFrontOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnInfillFrontOut.Click, BtnEM_InfillFrontOut.Click
+        SendCommand(S3500TEC.DCMD.InfillFrontOut)
+    End Sub
+
+    Private Sub BtnInfillFrontIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnInfillFrontIn.Click, BtnEM_InfillFrontIn.Click
+        SendCommand(S3500TEC.DCMD.InfillFrontIn)
+    End Sub
+
+    Private Sub BtnEM_MoveTapeInfillRear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEM_MoveTapeInfillRear.Click
+        SendCommand(S3500TEC.DCMD.InfillRearOut & Digits(Num_EM_MoveTape))
+    End Sub
+
+    Private Sub BtnEM_MoveTapeInfillFront_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEM_MoveTapeInfillFront.Click
+        SendCommand(S3500TEC.DCMD.InfillFrontOut & Digits(Num_EM_MoveTape))
+    End Sub
+
+    Private Sub BtnReadInfillStep_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnReadInfillStep.Click
+        If SendCommand(S3500TEC.DCMD.ReadInfillerStep) Then TxtInfillStep.Text = Mid(answer, 3)
+    End Sub
+
+    Private Sub BtnEM_FinalTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEM_FinalTest.Click
+        Dim commands As New List(Of String) From {S3500TEC.DCMD.ResetDrum}
+        For p As Integer = 1 To CInt(NuD_EM_FinalTest.Value)
+            commands.Add(S3500TEC.DCMD.PunchOneShot & Digits(NuD_EM_FinalTest, p))
+        Next
+        RunSequence("FINAL TEST", commands)
+    End Sub
+
+#End Region
+
+#Region "Tipper"
+
+    Private Sub BtnTP_TipperPadDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTP_TipperPadDown.Click
+        SendCommand(S3500TEC.DCMD.TipperPadDown & Digits(NuD_TP_PadPressure))
+    End Sub
+
+    Private Sub BtnTipperPadDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTipperPadDown.Click
+        SendCommand(S3500TEC.DCMD.TipperPadDown)
+    End Sub
+
+    Private Sub BtnTipperPadUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTipperPadUp.Click, BtnTP_TipperPadUp.Click
+        SendCommand(S3500TEC.DCMD.TipperPadUp)
+    End Sub
+
+    Private Sub BtnTipperResOn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTipperResOn.Click, BtnTP_TipperResOn.Click
+        SendCommand(S3500TEC.DCMD.TipperResistanceOn)
+    End Sub
+
+    Private Sub BtnTipperResOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTipperResOff.Click, BtnTP_TipperResOff.Click
+        SendCommand(S3500TEC.DCMD.TipperResistanceOff)
+    End Sub
+
+    Private Sub BtnGetTipperTemp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnGetTipperTemp.Click
+        If SendCommand(S3500TEC.DCMD.TipperReadTemp) Then TxtTipperTemp.Text = Mid(answer, 3)
+    End Sub
+
+    'Resistance on, then the temperature every interval until the timeout
+    Private Sub BtnTP_TestTemp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTP_TestTemp.Click
+        Dim interval As Integer
+        If Not Integer.TryParse(TxtTP_TimerInterval.Text, interval) OrElse interval <= 0 OrElse _
+           Not Integer.TryParse(TxtTP_timeout.Text, TempTimeout) OrElse TempTimeout <= 0 Then
+            LblStatus.Text = "STATUS: interval and timeout must be whole numbers of ms above 0"
+            Return
+        End If
+        If Not SendCommand(S3500TEC.DCMD.TipperResistanceOn) Then Return
+        TempTick = 0
+        TimerTemp.Interval = interval
+        TimerTemp.Start()
+        BtnTP_TestTemp.Enabled = False
+        BtnTP_StopTest.Enabled = True
+    End Sub
+
+    Private Sub TimerTemp_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerTemp.Tick
+        If SendCommand(S3500TEC.DCMD.TipperReadTemp) Then
+            TempReg = CInt(Mid(answer, 3))
+            TxtTP_temp.Text = TempReg.ToString
+        End If
+        TempTick += TimerTemp.Interval
+        If TempTick >= TempTimeout Then StopTempTest()
+    End Sub
+
+    Private Sub BtnTP_StopTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTP_StopTest.Click
+        StopTempTest()
+    End Sub
+
+    Private Sub StopTempTest()
+        TimerTemp.Stop()
+        BtnTP_TestTemp.Enabled = True
+        BtnTP_StopTest.Enabled = False
+        If SendCommand(S3500TEC.DCMD.TipperResistanceOff) Then
+            LblStatus.Text = "STATUS: TEST TEMP ended after " & TempTick & " ms at " & TempReg & " degrees, resistance off"
+        End If
     End Sub
 
 #End Region

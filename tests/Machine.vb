@@ -36,6 +36,22 @@ Friend Module Machine
         GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(button, New Object() {EventArgs.Empty})
     End Sub
 
+    ' The lines "command -> answer" that the driver logged for the form while act ran.
+    Friend Function Logged(ByVal act As Action) As String()
+        Dim log As String = Path.Combine(Folder, "S3500TEC.log")
+        Dim before As Integer = If(File.Exists(log), File.ReadAllLines(log).Length, 0)
+        act()
+        Return File.ReadAllLines(log).Skip(before).ToArray()
+    End Function
+
+    ' Sensor n of the machine as the driver reads it now, on the connection that is open.
+    Friend Function Sensor(ByVal n As Integer) As Char
+        Dim driver As New S3500TEC
+        Dim ans As String = ""
+        Assert.Equal(0, driver.GetSensors(ans))
+        Return ans.Chars(n + 1)
+    End Function
+
     ' Runs the form's message loop, so its timers tick, until done() or the time is up.
     Friend Function WaitFor(ByVal done As Func(Of Boolean), Optional ByVal ms As Integer = 3000) As Boolean
         Dim watch As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
