@@ -483,4 +483,154 @@ Partial Public Class SensorForm
 
 #End Region
 
+#Region "Feeder"
+
+    Private Sub BtnFeederPhotoCalib_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFeederPhotoCalib.Click
+        SendCommand(S3500TEC.DCMD.FeederPhotoCalib & TxtFeederPhotoCalib.Text)
+    End Sub
+
+    Private Sub BtnFD_PhotoCalib_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFD_PhotoCalib.Click
+        SendCommand(S3500TEC.DCMD.FeederPhotoCalib & Digits(NuD_FD_EjectionFeeder))
+    End Sub
+
+    Private Sub BtnFeederReadParam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFeederReadParam.Click
+        SendCommand(S3500TEC.DCMD.FeederReadPhoto & TxtFeederReadParam.Text)
+    End Sub
+
+    Private Sub BtnFeederEject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFeederEject.Click
+        SendCommand(S3500TEC.DCMD.FeederEjectCard & TxtFeederEject.Text)
+    End Sub
+
+    Private Sub BtnFD_EjectionTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFD_EjectionTest.Click
+        Dim commands As New List(Of String)
+        For card As Integer = 1 To CInt(NuD_FD_NumEject.Value)
+            commands.Add(S3500TEC.DCMD.FeederEjectCard & Digits(NuD_FD_EjectionFeeder))
+        Next
+        RunSequence("EJECTION TEST", commands)
+    End Sub
+
+    Private Sub BtnFeederNumbers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFeederNumbers.Click
+        SendCommand(S3500TEC.DCMD.FeederNumber)
+    End Sub
+
+    Private Sub BtnFeederFwVersion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFeederFwVersion.Click
+        SendCommand(S3500TEC.DCMD.FeederFwVer)
+    End Sub
+
+#End Region
+
+#Region "Carriage"
+
+    Private Sub BtnCR_AlignedToX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCR_AlignedToX.Click
+        SendCommand(S3500TEC.DCMD.CarroAlignedToX & Digits(NuD_CR_PwmX))
+    End Sub
+
+    Private Sub BtnCarroAlignedToX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCarroAlignedToX.Click
+        SendCommand(S3500TEC.DCMD.CarroAlignedToX)
+    End Sub
+
+    Private Sub BtnCR_AlignedToY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCR_AlignedToY.Click
+        SendCommand(S3500TEC.DCMD.CarroAlignedToY & Digits(NuD_CR_PwmY))
+    End Sub
+
+    Private Sub BtnCarroAlignedToY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCarroAlignedToY.Click
+        SendCommand(S3500TEC.DCMD.CarroAlignedToY)
+    End Sub
+
+    Private Sub BtnCR_AutoCalibXYaxis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCR_AutoCalibXYaxis.Click
+        SendCommand(S3500TEC.DCMD.CarroAutoCalibXYaxis)
+    End Sub
+
+    Private Sub BtnCarroLoadCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCarroLoadCard.Click, BtnCR_LoadCard0.Click, BtnCR_LoadCard1.Click
+        SendCommand(S3500TEC.DCMD.CarroLoadCard)
+    End Sub
+
+    Private Sub BtnCarroUnLoadCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCarroUnLoadCard.Click, BtnCR_UnLoadCard.Click
+        SendCommand(S3500TEC.DCMD.CarroUnloadCard)
+    End Sub
+
+    Private Sub BtnCarroStopMotor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCarroStopMotor.Click, BtnCR_StopMotor.Click, BtnCR_StopMotor1.Click
+        SendCommand(S3500TEC.DCMD.CarroStoptMotor)
+    End Sub
+
+    Private Sub BtnCarroCycleInX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCarroCycleInX.Click, BtnCR_CycleInX.Click
+        SendCommand(S3500TEC.DCMD.CarroCycleInX)
+    End Sub
+
+    Private Sub BtnCarroCycleInY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCarroCycleInY.Click, BtnCR_CycleInY.Click
+        SendCommand(S3500TEC.DCMD.CarroCycleInY)
+    End Sub
+
+    Private Sub BtnCarroStopCycle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCarroStopCycle.Click, BtnCR_StopCycle.Click
+        SendCommand(S3500TEC.DCMD.CarroStopCycle)
+    End Sub
+
+    Private Sub BtnCarroLiftDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCarroLiftDown.Click, BtnCR_LifterDown.Click
+        SendCommand(S3500TEC.DCMD.CarroMoveLiftDown)
+    End Sub
+
+    Private Sub BtnCarroLiftUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCarroLiftUp.Click, BtnCR_LifterUp.Click
+        SendCommand(S3500TEC.DCMD.CarroMoveLiftUp)
+    End Sub
+
+    Private Sub BtnCarroLineUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCarroLineUp.Click
+        SendCommand(S3500TEC.DCMD.CarroLineUp)
+    End Sub
+
+    Private Sub BtnCR_PreloadCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCR_PreloadCard.Click
+        SendCommand(Chr(S3500TEC.CMD.PreLoad) & Digits(NuD_CR_PreloadfromFeeder) & Digits(NuD_CR_Yoffset))
+    End Sub
+
+    Private Sub BtnCR_LoadCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCR_LoadCard.Click
+        SendCommand(Chr(S3500TEC.CMD.LoadCard))
+    End Sub
+
+    Private Sub BtnCR_PrinterPeload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCR_PrinterPeload.Click
+        SendCommand(S3500TEC.DCMD.CarroPrinterPreload & Digits(NuD_CR_PrinterOffset))
+    End Sub
+
+    Private Sub BtnCR_EjectCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCR_EjectCard.Click, BtnCREM_EjectCard.Click
+        SendCommand(Chr(S3500TEC.CMD.EjectCard))
+    End Sub
+
+    Private Sub BtnCR_FinalTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCR_FinalTest.Click
+        RunSequence("FINAL TEST", New List(Of String) From {S3500TEC.DCMD.CarroAutoCalibXYaxis, S3500TEC.DCMD.CarroLoadCard, _
+            S3500TEC.DCMD.CarroAlignedToX, S3500TEC.DCMD.CarroAlignedToY, S3500TEC.DCMD.CarroMoveLiftDown, _
+            S3500TEC.DCMD.CarroMoveLiftUp, S3500TEC.DCMD.CarroUnloadCard})
+    End Sub
+
+#End Region
+
+#Region "Carriage emboss"
+
+    Private Sub BtnCREM_XhomeXend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCREM_XhomeXend.Click
+        SendCommand(S3500TEC.DCMD.EvalXhomeXendDistance)
+    End Sub
+
+    Private Sub BtnCREM_GetXhomeXend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCREM_GetXhomeXend.Click
+        SendCommand(S3500TEC.DCMD.GetXhomeXendDistance)
+    End Sub
+
+    Private Sub BtnWriteStartXYParam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnWriteStartXYParam.Click
+        SendCommand(Chr(S3500TEC.CMD.SetJobParam) & Digits(NuD_CREM_Xstart) & Digits(NuD_CREM_Ystart))
+    End Sub
+
+    Private Sub BtnCREM_LoadCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCREM_LoadCard.Click
+        SendCommand(Chr(S3500TEC.CMD.LoadCard) & Digits(NuD_CREM_PreloadfromFeeder))
+    End Sub
+
+    Private Sub BtnCREM_EmbossCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCREM_EmbossCard.Click
+        SendCommand(Chr(S3500TEC.CMD.Personalize) & New String("0"c, 16))
+    End Sub
+
+    Private Sub BtnCREM_EmbossDrum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCREM_EmbossDrum.Click
+        Dim commands As New List(Of String)
+        For p As Integer = 1 To CInt(Num_EM_Punch.Maximum)
+            commands.Add(S3500TEC.DCMD.PunchOneShot & Digits(Num_EM_Punch, p))
+        Next
+        RunSequence("EMBOSS DRUM", commands)
+    End Sub
+
+#End Region
+
 End Class
