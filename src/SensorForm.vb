@@ -633,4 +633,89 @@ Partial Public Class SensorForm
 
 #End Region
 
+#Region "Machine"
+
+    Private Sub BtnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnReset.Click
+        SendCommand(Chr(S3500TEC.CMD.HwReset))
+    End Sub
+
+    Private Sub btnDisableReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDisableReset.Click
+        SendCommand(Chr(S3500TEC.CMD.HwReset) & "0")
+    End Sub
+
+    Private Sub BtnGetParametes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnGetParametes.Click
+        SendCommand(Chr(S3500TEC.CMD.GetParam))
+    End Sub
+
+    Private Sub BtnGetFwVer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnGetFwVer.Click
+        SendCommand(Chr(S3500TEC.CMD.GetVers))
+    End Sub
+
+    Private Sub BtnReadSN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnReadSN.Click
+        If SendCommand(S3500TEC.DCMD.ReadSerialNumber) Then TxtMachineSN.Text = Mid(answer, 3)
+    End Sub
+
+    Private Sub BtnWriteSN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnWriteSN.Click
+        SendCommand(S3500TEC.DCMD.WriteSerialNumber & TxtMachineSN.Text)
+    End Sub
+
+    Private Sub BtnOpenDisplay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOpenDisplay.Click
+        SendCommand(Chr(S3500TEC.CMD.CoverOpen) & Chr(S3500TEC.Cover.Display) & Digits(NuD_DisplayOpenTimeout))
+    End Sub
+
+    Private Sub BtnCloseDisplay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCloseDisplay.Click
+        SendCommand(Chr(S3500TEC.CMD.CoverClose) & Chr(S3500TEC.Cover.Display) & Digits(NuD_DisplayCloseTimeout))
+    End Sub
+
+    Private Sub BtnUnlockFeeders_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUnlockFeeders.Click
+        SendCommand(Chr(S3500TEC.CMD.CoverOpen) & Chr(S3500TEC.Cover.MultiFeeder))
+    End Sub
+
+    Private Sub BtnLockFeeders_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLockFeeders.Click
+        SendCommand(Chr(S3500TEC.CMD.CoverClose) & Chr(S3500TEC.Cover.MultiFeeder))
+    End Sub
+
+    Private Sub BtnUnlockTopCover_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUnlockTopCover.Click
+        SendCommand(Chr(S3500TEC.CMD.CoverOpen) & Chr(S3500TEC.Cover.S3000TopCover))
+    End Sub
+
+    Private Sub BtnLockTopCover_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLockTopCover.Click
+        SendCommand(Chr(S3500TEC.CMD.CoverClose) & Chr(S3500TEC.Cover.S3000TopCover))
+    End Sub
+
+    Private Sub BtnUnlockNegativeReject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUnlockNegativeReject.Click
+        SendCommand(Chr(S3500TEC.CMD.CoverOpen) & Chr(S3500TEC.Cover.RejectNegative))
+    End Sub
+
+    Private Sub LockNegativeReject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LockNegativeReject.Click
+        SendCommand(Chr(S3500TEC.CMD.CoverClose) & Chr(S3500TEC.Cover.RejectNegative))
+    End Sub
+
+#End Region
+
+#Region "Cleaning"
+
+    Private Sub Btn_CL_CleanFeeder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_CL_CleanFeeder.Click
+        SendCommand(Chr(S3500TEC.CMD.CleanCycle) & Digits(NuD_CL_Feeders))
+    End Sub
+
+    Private Sub Btn_CL_ThermoBasicClean_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_CL_ThermoBasicClean.Click
+        SendThermoCommand(Chr(S3500TEC.CMD.CleanCycle) & "1")
+    End Sub
+
+    Private Sub Btn_CL_ThermoAdvancedClean_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_CL_ThermoAdvancedClean.Click
+        SendThermoCommand(Chr(S3500TEC.CMD.CleanCycle) & "2")
+    End Sub
+
+    'The printing module answers plain text; a failure leaves LastError alone
+    Private Sub SendThermoCommand(ByVal command As String)
+        If _S3500.ExecuteThermoCommand(command, answer) Then
+            LblStatus.Text = "STATUS: " & command & " " & answer
+        Else
+            LblStatus.Text = "STATUS: " & command & " failed: " & answer
+        End If
+    End Sub
+
+#End Region
+
 End Class

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 Public Class ConnectionTests
 
@@ -18,9 +17,8 @@ Public Class ConnectionTests
     Public Sub ACommandBeforeOpenConnectionShowsTheDriversRefusal()
         Using form As SensorForm = NewForm()
             Click(form.BtnEmbCloseCon)
-            Dim send As MethodInfo = GetType(SensorForm).GetMethod("SendCommand", BindingFlags.Instance Or BindingFlags.NonPublic)
-            Assert.False(CBool(send.Invoke(form, New Object() {"V"})))
-            Assert.Contains("1 Communication not open", form.LblStatus.Text)
+            Click(form.BtnGetFwVer)
+            Assert.Equal("STATUS: V failed: 1 Communication not open", form.LblStatus.Text)
         End Using
     End Sub
 
