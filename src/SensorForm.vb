@@ -191,6 +191,7 @@ Partial Public Class SensorForm
 
     Private Sub SensorForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         _S3500 = New S3500TEC
+        L2P = New DeviceLink
         ColorTrue = Color.LimeGreen
         ColorFalse = Color.LightGray
         ColorError = Color.Red
@@ -715,6 +716,64 @@ Partial Public Class SensorForm
             LblStatus.Text = "STATUS: " & command & " failed: " & answer
         End If
     End Sub
+
+#End Region
+
+#Region "Firmware download"
+
+    Private Sub BtnFWdownload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFWdownload.Click
+        Using dlg As New OpenFileDialog
+            If dlg.ShowDialog(Me) <> DialogResult.OK Then Return
+            MpmFile = dlg.FileName
+        End Using
+        FwDownload(MpmFile)
+    End Sub
+
+    'Sends the file to the machine over L2 in blocks of 128 bytes; returns the bytes sent or a DeviceLink.MsgErr
+    Friend Function FwDownload(ByVal fileName As String) As Integer
+        Const BlockSize As Integer = 128
+        Dim image() As Byte = IO.File.ReadAllBytes(fileName)
+        If image.Length = 0 Then
+            LblStatus.Text = "STATUS: FW DOWNLOAD failed: " & DeviceLink.MsgErr.InvalidFwFile.ToString
+            Return (DeviceLink.MsgErr.InvalidFwFile)
+        End If
+        'The serial port is the machine's: the driver lets it go first
+        If ConnOpened Then BtnCloseCon_Click(Me, EventArgs.Empty)
+        If Not L2P.ComOpen(ComPort, 115200) Then
+            LblStatus.Text = "STATUS: FW DOWNLOAD failed: cannot open " & ComPort
+            Return (DeviceLink.MsgErr.PortClosed)
+        End If
+
+        Dim blocks As Integer = (image.Length + BlockSize - 1) \ BlockSize
+        Dim res As Integer = DeviceLink.MsgErr.CmdOK
+        PrgBarFw.Maximum = blocks
+        PrgBarFw.Value = 0
+        PrgBarFw.Visible = True
+        For block As Integer = 0 To blocks - 1
+            L2Msg.STX = &H2
+            L2Msg.RxName = S3500TEC.CMD.Broadcast
+            L2Msg.RxAddr = S3500TEC.CMD.Broadcast
+            L2Msg.TxName = S3500TEC.CMD.Broadcast
+            L2Msg.TxAddr = S3500TEC.CMD.Broadcast
+            L2Msg.PROG = ProgCnt
+            L2Msg.CMD = New Byte() {S3500TEC.CMD.FwDownload}
+            L2Msg.DATA = image.Skip(block * BlockSize).Take(BlockSize).ToArray()
+            L2Msg.ETX = &H3
+            res = L2P.SendMsg(L2Msg, ProgCnt)
+            If res < 0 Then
+                LblStatus.Text = "STATUS: FW DOWNLOAD failed at block " & (block + 1) & " of " & blocks & ": " & CType(res, DeviceLink.MsgErr).ToString
+                Exit For
+            End If
+            ProgCnt = CByte((ProgCnt + 1) And &HFF)
+            PrgBarFw.PerformStep()
+            PrgBarFw.Refresh()
+        Next
+        L2P.ComClose()
+        PrgBarFw.Visible = False
+        If res < 0 Then Return (res)
+        LblStatus.Text = "STATUS: FW DOWNLOAD done, " & image.Length & " bytes sent"
+        Return (image.Length)
+    End Function
 
 #End Region
 
