@@ -13,8 +13,9 @@
 
 #define SENSORS 53
 #define FEEDERS 7
-#define AMBIENT 250 /* tipper temperature in tenths of a degree */
-#define TIPPER_MAX 1800
+#define DEGREE 1000000LL /* tipper temperature in millionths of a degree */
+#define AMBIENT (25 * DEGREE)
+#define TIPPER_MAX (180 * DEGREE)
 
 static char log_path[4096];
 static int log_on, configured, opened;
@@ -22,13 +23,14 @@ static char last_error[256];
 
 /* The simulated machine; HwReset puts it back to machine_start(). */
 static struct {
-    int drum_pos, drum_offset, drum_motor, punches;
+    int drum_pos, drum_offset;
     int rear_out, front_out, infill_step;
-    int pad_down, pad_pressure, resistance, temp; /* temp in tenths of a degree */
+    int pad_down, pad_pressure, resistance;
+    long long temp;
     struct timespec temp_time;
     int card_loaded, lifter_down, cycle, xdistance, embossed;
     int cards[FEEDERS + 1], path[FEEDERS + 1];
-    int cover[5], display_timeout;
+    int cover[5];
     char serial[1024], param[1024], job[1024];
 } m;
 
@@ -49,10 +51,8 @@ static void tipper_update(void)
 {
     struct timespec now;
     clock_gettime(CLOCK_MONOTONIC, &now);
-    long ms = (now.tv_sec - m.temp_time.tv_sec) * 1000 + (now.tv_nsec - m.temp_time.tv_nsec) / 1000000;
-    if (ms <= 0)
-        return;
-    m.temp += m.resistance ? (int)(ms / 5) : -(int)(ms / 20);
+    long long us = (now.tv_sec - m.temp_time.tv_sec) * 1000000LL + (now.tv_nsec - m.temp_time.tv_nsec) / 1000;
+    m.temp += (m.resistance ? 20 : -5) * us;
     if (m.temp > TIPPER_MAX)
         m.temp = TIPPER_MAX;
     if (m.temp < AMBIENT)
@@ -97,13 +97,10 @@ static int number(const char *s, int def)
     return strlen(s) <= 5 && digits(s) ? atoi(s) : -1;
 }
 
-static int feeder_sensor(int f, int which) /* which: 0 empty, 1 path input, 2 near end, 3 outbin full */
+/* Sensor of feeder f (2 to 7); which: 0 empty, 1 path input, 2 near end. */
+static int feeder_sensor(int f, int which)
 {
-    if (f < 2)
-        return 0;
-    if (f == 2)
-        return 27 + which;
-    return which < 3 ? 31 + 3 * (f - 3) + which : 0;
+    return f == 2 ? 27 + which : 31 + 3 * (f - 3) + which;
 }
 
 static void sensors(char *s)
@@ -220,8 +217,6 @@ static char run(const char *c, char *data)
             if (c[0] < 1 || c[0] > 4 || number(c + 1, 0) < 0)
                 return '2';
             m.cover[(int)c[0]] = k == '(';
-            if (c[0] == 4)
-                m.display_timeout = number(c + 1, 0);
             return '0';
         }
         return '2';
@@ -239,12 +234,10 @@ static char run(const char *c, char *data)
         if (n > 113)
             return 'R';
         m.drum_pos = n;
-        m.punches++;
         sprintf(data, "%03d", n);
     } else if (IS("DEM")) {
         if (strlen(c) != 1 || !strchr("0FR", c[0]))
             return '2';
-        m.drum_motor = c[0];
         strcpy(data, c);
     } else if (IS("DEI")) {
         if (!c[0] || !strchr("0123", c[0]))
@@ -278,7 +271,7 @@ static char run(const char *c, char *data)
     } else if (IS("DTT")) {
         NOARG;
         tipper_update();
-        sprintf(data, "%03d", m.temp / 10);
+        sprintf(data, "%03lld", m.temp / DEGREE);
     } else if (IS("DFC") || IS("DFR") || IS("DFE")) {
         char k = c[-1];
         NUM(-1);
