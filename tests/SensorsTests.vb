@@ -3,7 +3,7 @@ Public Class SensorsTests
     <Fact>
     Public Sub ReadShowsTheMachineStateAndThePrintingModule()
         Using form As SensorForm = OpenForm()
-            Dim driver As S3500TEC = OpenDriver()
+            Dim driver As New S3500TEC
             Dim ans As String = ""
             Assert.True(driver.ExecuteCommand(S3500TEC.DCMD.CarroMoveLiftDown, ans))
             Assert.True(driver.ExecuteCommand(Chr(S3500TEC.CMD.CoverOpen) & Chr(S3500TEC.Cover.S3000TopCover), ans))
@@ -28,7 +28,7 @@ Public Class SensorsTests
     <Fact>
     Public Sub AutoRefreshReadsOnEachTickUntilStop()
         Using form As SensorForm = OpenForm()
-            Dim driver As S3500TEC = OpenDriver()
+            Dim driver As New S3500TEC
             Dim ans As String = ""
             form.ChkBoxReadContinuosly.Checked = True
             form.TxtSRTime.Text = "50"
@@ -72,7 +72,7 @@ Public Class SensorsTests
     <Fact>
     Public Sub TheFeederTabReadShowsFeederTwo()
         Using form As SensorForm = OpenForm()
-            Dim driver As S3500TEC = OpenDriver()
+            Dim driver As New S3500TEC
             Dim ans As String = ""
             Assert.True(driver.ExecuteCommand(S3500TEC.DCMD.FeederEjectCard & "2", ans))
             Assert.True(driver.ExecuteCommand(Chr(S3500TEC.CMD.CoverOpen) & Chr(S3500TEC.Cover.MultiFeeder), ans))
