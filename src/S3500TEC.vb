@@ -536,7 +536,7 @@ Public Class S3500TEC
 						Return (False)
 					End If
 				End If
-			Case 1
+			Case Is > 0
 				' Generic error. Use MCH_GetErrorMessage to know more about error
 				answer = Answer0.ToString
 				_LastError.SetError(1, answer)
