@@ -124,8 +124,7 @@ Public Class DeviceLink
     End Function
 
     ''' <summary>
-    ''' Same frame order as MsgToByteArray, but as text, because Polling writes the frame as a
-    ''' string. CMD must not be Nothing.
+    ''' Same frame order as MsgToByteArray, but as text. CMD must not be Nothing.
     ''' </summary>
     Friend Function MsgToString(ByVal L2msg As DeviceLink.MSG) As String
         Dim StatusString As String = ""
@@ -172,6 +171,16 @@ Public Class DeviceLink
 
         Return (Msg2Send)
 
+    End Function
+
+    ''' <summary>
+    ''' Index of the first place where Pattern stands in Bytes with a byte after it, or -1.
+    ''' </summary>
+    Private Shared Function IndexOfBytes(ByVal Bytes() As Byte, ByVal Pattern() As Byte) As Integer
+        For Idx As Integer = 0 To Bytes.Length - Pattern.Length - 1
+            If Bytes.Skip(Idx).Take(Pattern.Length).SequenceEqual(Pattern) Then Return (Idx)
+        Next
+        Return (-1)
     End Function
 
 #Region " COM PORT "
@@ -279,17 +288,18 @@ Public Class DeviceLink
         While True
             L2msg.PROG = ProgCnt
             L2msg.CRC = CalcCRC(L2msg)
-            Dim StatusString As String = ""
-            StatusString = MsgToString(L2msg)
-            mySerialPort.Write(StatusString)
+            Dim Msg2Send() As Byte
+            Msg2Send = MsgToByteArray(L2msg)
+            mySerialPort.Write(Msg2Send, 0, Msg2Send.Length)
             Wait_ms(100)
 
             If mySerialPort.BytesToRead > 0 Then   'If he returns more, we don't care.
                 BytesIn = mySerialPort.BytesToRead 'Probably an ACK or Ready back
             Else
                 Timer_ms(1000)
-                While TimeElapsed = False And mySerialPort.BytesToRead = 0 And CheckDataLen < 65535
+                While TimeElapsed = False And mySerialPort.BytesToRead = 0
                     CheckDataLen = CheckDataLen + 1
+                    System.Windows.Forms.Application.DoEvents()
                 End While
                 BytesIn = mySerialPort.BytesToRead
                 If BytesIn = 0 Then 'No reply
@@ -298,16 +308,17 @@ Public Class DeviceLink
             End If
 
             ReDim MsgReply(0 To (BytesIn - 1))
-            BytesRead = mySerialPort.Read(MsgReply, 0, mySerialPort.BytesToRead)
+            BytesRead = mySerialPort.Read(MsgReply, 0, BytesIn)
+            If BytesRead < 9 Then Return (MsgErr.NoReply) 'Not a whole frame
             Select Case MsgReply(6)
                 Case READY
                     Return (READY)
                 Case BUSY
                     ProgCnt += 1
                 Case Else
-                    Dim Idx As Integer = Array.IndexOf(MsgReply, ExpectedReply)
+                    Dim Idx As Integer = IndexOfBytes(MsgReply, ExpectedReply)
                     If Idx > 0 Then  'Error Code character
-                        Return (MsgReply(Idx + L2msg.CMD.Count))
+                        Return (MsgReply(Idx + ExpectedReply.Count))
                     Else 'Missing error code character
                         Return (-1)
                     End If
@@ -345,9 +356,10 @@ Public Class DeviceLink
             BytesIn = mySerialPort.BytesToRead 'Probably an ACK or Ready back
         Else
             Timer_ms(1000)
-            ' Ends on the first received byte or after 65535 passes, whichever comes first.
-            While TimeElapsed = False And mySerialPort.BytesToRead = 0 And CheckDataLen < 65535
+            ' Ends on the first received byte or when the one-second timer ticks, which DoEvents lets it do.
+            While TimeElapsed = False And mySerialPort.BytesToRead = 0
                 CheckDataLen = CheckDataLen + 1
+                System.Windows.Forms.Application.DoEvents()
             End While
             BytesIn = mySerialPort.BytesToRead
             If BytesIn = 0 Then 'No reply
@@ -356,7 +368,9 @@ Public Class DeviceLink
         End If
 
         ReDim MsgReply(0 To (BytesIn - 1))
-        BytesRead = mySerialPort.Read(MsgReply, 0, mySerialPort.BytesToRead)
+        BytesRead = mySerialPort.Read(MsgReply, 0, BytesIn)
+        ' A frame has at least 9 bytes: the 6 header bytes, a status or command byte, ETX and CRC.
+        If BytesRead < 9 Then Return (MsgErr.NoReply)
 
         ' Byte 6 is the first byte after the header; it holds either a status code or the echoed
         ' command.
@@ -384,34 +398,20 @@ Public Class DeviceLink
             L2msg.TxName = MsgReply(3)
             L2msg.TxAddr = MsgReply(4)
             L2msg.PROG = MsgReply(5)
+            ' The echoed command goes to Echo, so the command sent stays for the comparison and the caller.
+            Dim Echo(0 To L2msg.CMD.Count - 1) As Byte
             If L2msg.CMD.Count = 1 Then
-                L2msg.CMD(0) = MsgReply(6)
+                Echo(0) = MsgReply(6)
             Else
-                Buffer.BlockCopy(MsgReply, 6, L2msg.CMD, 0, L2msg.CMD.Count)
+                Buffer.BlockCopy(MsgReply, 6, Echo, 0, L2msg.CMD.Count)
             End If
 
 
             Select Case L2msg.CMD.Count
                 Case 1
-                    If MsgReply(6) = L2msg.CMD(0) And MsgReply(7) = CMDOK Then
+                    If Echo(0) = L2msg.CMD(0) And MsgReply(7) = CMDOK Then
                         ' Reply layout is 6 header bytes, the echoed command, CMDOK, the data, ETX
                         ' and CRC. A 14-byte reply therefore holds 4 data bytes.
-                        ReDim L2msg.DATA(0 To (BytesRead - 10))
-
-                        'Convert Data from Binary to String
-                        Buffer.BlockCopy(MsgReply, 8, L2msg.DATA, 0, BytesRead - 10)
-                        If Not IsNothing(Data) Then Data = System.Text.Encoding.ASCII.GetString(L2msg.DATA)
-
-                        Return (BytesRead)
-                    Else
-                        ReDim L2msg.DATA(0 To (BytesRead - 9))
-                        Buffer.BlockCopy(MsgReply, 7, L2msg.DATA, 0, BytesRead - 9)
-                        If Not IsNothing(Data) Then Data = System.Text.Encoding.ASCII.GetString(L2msg.DATA)
-                        Return (MsgErr.CmdError)
-                    End If
-                Case Else
-                    Dim Idx As Integer = Array.IndexOf(MsgReply, L2msg.CMD)
-                    If (Idx > 0) And MsgReply(Idx + L2msg.CMD.Count) = CMDOK Then
                         ReDim L2msg.DATA(0 To (BytesRead - 11))
 
                         'Convert Data from Binary to String
@@ -420,7 +420,24 @@ Public Class DeviceLink
 
                         Return (BytesRead)
                     Else
-                        ReDim L2msg.DATA(0 To (BytesRead - 9))
+                        ReDim L2msg.DATA(0 To (BytesRead - 10))
+                        Buffer.BlockCopy(MsgReply, 7, L2msg.DATA, 0, BytesRead - 9)
+                        If Not IsNothing(Data) Then Data = System.Text.Encoding.ASCII.GetString(L2msg.DATA)
+                        Return (MsgErr.CmdError)
+                    End If
+                Case Else
+                    Dim Idx As Integer = IndexOfBytes(MsgReply, L2msg.CMD)
+                    If (Idx > 0) And MsgReply(Idx + L2msg.CMD.Count) = CMDOK Then
+                        ' The data follow CMDOK and end before ETX and CRC.
+                        ReDim L2msg.DATA(0 To (BytesRead - Idx - L2msg.CMD.Count - 4))
+
+                        'Convert Data from Binary to String
+                        Buffer.BlockCopy(MsgReply, Idx + L2msg.CMD.Count + 1, L2msg.DATA, 0, BytesRead - Idx - L2msg.CMD.Count - 3)
+                        If Not IsNothing(Data) Then Data = System.Text.Encoding.ASCII.GetString(L2msg.DATA)
+
+                        Return (BytesRead)
+                    Else
+                        ReDim L2msg.DATA(0 To (BytesRead - 10))
                         Buffer.BlockCopy(MsgReply, 7, L2msg.DATA, 0, BytesRead - 9)
                         If Not IsNothing(Data) Then Data = System.Text.Encoding.ASCII.GetString(L2msg.DATA)
                         Return (MsgErr.CmdError)

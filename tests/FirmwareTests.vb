@@ -78,4 +78,41 @@ Public Class DeviceLinkTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub AReplyToASingleByteCommandCarriesItsDataOnlyWhenItEchoesTheCommand()
+        Using line As New SerialLine
+            Dim msg As DeviceLink.MSG = Message(&H56)
+            Dim data As String = ""
+            line.Send(0, SerialLine.Frame(&H56, &H30, &H33, &H2E, &H32, &H31))
+            Assert.Equal(14, line.Link.SendMsg(msg, , data))
+            Assert.Equal("3.21", data)
+            line.Send(0, SerialLine.Frame(&H57, &H30, &H31))
+            Assert.Equal(CInt(DeviceLink.MsgErr.CmdError), line.Link.SendMsg(msg, , data))
+            Assert.Equal("01", data)
+            Assert.Equal(New Byte() {&H56}, msg.CMD)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AReplyToATwoByteCommandCarriesTheDataAfterTheEchoAndCmdOk()
+        Using line As New SerialLine
+            Dim msg As DeviceLink.MSG = Message(&H44)
+            msg.CMD = New Byte() {&H44, &H54}
+            Dim data As String = ""
+            line.Send(0, SerialLine.Frame(&H44, &H54, &H30, &H34, &H32))
+            Assert.Equal(13, line.Link.SendMsg(msg, , data))
+            Assert.Equal("42", data)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SendMsgWaitsForALateReplyAndTakesAShortOneAsNoReply()
+        Using line As New SerialLine
+            line.Send(100, SerialLine.Frame(&H6))
+            Assert.Equal(CInt(DeviceLink.MsgErr.CmdOK), line.Link.SendMsg(Message(&H58, 1)))
+            line.Send(0, &H6)
+            Assert.Equal(CInt(DeviceLink.MsgErr.NoReply), line.Link.SendMsg(Message(&H58, 1)))
+        End Using
+    End Sub
+
 End Class

@@ -68,3 +68,43 @@ Friend Module Machine
     End Function
 
 End Module
+
+' A second serial line, COM38, that the test answers itself at the machine's end, with DeviceLink open on it.
+Friend Class SerialLine
+    Implements IDisposable
+
+    Friend ReadOnly Link As New DeviceLink
+    Private ReadOnly Socat As Process
+    Private ReadOnly Machine As New Ports.SerialPort("COM38.machine", 115200)
+
+    Friend Sub New()
+        Socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=COM38 pty,raw,echo=0,link=COM38.machine") With {.UseShellExecute = False})
+        Assert.True(WaitFor(Function() File.Exists("COM38") And File.Exists("COM38.machine")))
+        Machine.Open()
+        Assert.True(Link.ComOpen("COM38", 115200))
+    End Sub
+
+    ' Writes bytes as the machine, after ms milliseconds when ms > 0.
+    Friend Sub Send(ByVal ms As Integer, ByVal ParamArray bytes() As Byte)
+        If ms = 0 Then Machine.Write(bytes, 0, bytes.Length) Else Threading.Tasks.Task.Delay(ms).ContinueWith(Sub(t) Send(0, bytes))
+    End Sub
+
+    ' A reply frame: STX, the four addresses and PROG, body, ETX, CRC (XOR from the first address to the body).
+    Friend Shared Function Frame(ByVal ParamArray body() As Byte) As Byte()
+        Dim bytes As New List(Of Byte)(New Byte() {2, 3, 4, 1, 2, 5})
+        bytes.AddRange(body)
+        bytes.Add(3)
+        bytes.Add(bytes.Skip(1).Take(bytes.Count - 2).Aggregate(CByte(0), Function(crc, b) crc Xor b))
+        Return bytes.ToArray()
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Link.ComClose()
+        Machine.Close()
+        Socat.Kill()
+        Socat.WaitForExit()
+        File.Delete("COM38")
+        File.Delete("COM38.machine")
+    End Sub
+
+End Class

@@ -20,9 +20,6 @@ Module S3500Link
         Dim frame As New List(Of Byte)
         image = args(1)
         File.WriteAllBytes(image, New Byte() {})
-        ' DeviceLink waits only a few milliseconds for an answer and Mono compiles a method on its first call,
-        ' so the answer's path runs once here, on a download frame with no data.
-        Answer(New Byte() {STX, 0, 0, 0, 0, 0, FwDownload, ETX, FwDownload})
         port.ReadTimeout = 100
         port.Open()
         Do
