@@ -443,11 +443,9 @@ Public Class S3500TEC
 
 	Public Function SampleTestFunction1() As Boolean
 		Dim strAns As String = ""
-		Dim bSuccess As Boolean = False
 		' Passes when the driver call succeeds and the status character is '0'; the answer
 		' text is discarded.
-		bSuccess = InternalExecuteCommand("V", strAns)
-		Return bSuccess
+		Return InternalExecuteCommand("V", strAns)
 	End Function
 
 	'Comments: Execute command S and check the expected number of 1 in the answer
@@ -481,31 +479,27 @@ Public Class S3500TEC
 
 #Region "Private Methods"
 	Private Function StringToHex(ByVal value As String) As String
-		Dim char0 As Char
-		Dim ars() As Char
+		Dim chars() As Char
 		Dim sRes As String = String.Empty
 		Dim c As Integer
-		ars = value.ToCharArray
+		chars = value.ToCharArray
 
-		For c = 0 To ars.Length - 1
-			char0 = ars(c)
+		For c = 0 To chars.Length - 1
 			' Each character becomes two uppercase hex digits, e.g. "s" becomes "73" and "V"
 			' becomes "56".
-			sRes += Asc(char0).ToString("X").PadLeft(2, "0"c)
+			sRes += Asc(chars(c)).ToString("X").PadLeft(2, "0"c)
 		Next
 
 		Return sRes
 	End Function
 
 	Private Function HexToString(ByVal value As String) As String
-		Dim char0 As Char
 		Dim sRes As String = String.Empty
 
 		' Reads the input two digits at a time; an odd number of digits makes Substring(c, 2)
 		' throw on the last pair.
 		For c As Integer = 0 To value.Length - 1 Step 2
-			char0 = Chr(Integer.Parse(value.Substring(c, 2), Globalization.NumberStyles.HexNumber))
-			sRes += char0
+			sRes += Chr(Integer.Parse(value.Substring(c, 2), Globalization.NumberStyles.HexNumber))
 		Next
 
 		Return sRes
@@ -513,15 +507,15 @@ Public Class S3500TEC
 
 	Private Function InternalExecuteCommand(ByVal command As String, ByRef answer As String) As Boolean
 		_LastError.Clear()
-		Dim Answer0 As New System.Text.StringBuilder(MaxBufferSize)
+		Dim AnswerBuffer As New System.Text.StringBuilder(MaxBufferSize)
 		' Device 1 is the embosser. The command goes out hex-encoded and the answer comes back
 		' hex-encoded, so MaxBufferSize of 1024 digits holds at most 512 decoded characters.
-		Dim res As Integer = DLLPassThroughHEX(1, StringToHex(command), Answer0, MaxBufferSize)
+		Dim res As Integer = DLLPassThroughHEX(1, StringToHex(command), AnswerBuffer, MaxBufferSize)
 
 		Select Case res
 			Case 0
 				'OK
-				answer = HexToString(Answer0.ToString)
+				answer = HexToString(AnswerBuffer.ToString)
 				' An answer of zero or one character has no status character. It falls through
 				' to the final return, which reports success because the error was cleared at
 				' the start.
@@ -538,7 +532,7 @@ Public Class S3500TEC
 				End If
 			Case Is > 0
 				' Generic error. Use MCH_GetErrorMessage to know more about error
-				answer = Answer0.ToString
+				answer = AnswerBuffer.ToString
 				_LastError.SetError(1, answer)
 				Return (False)
 			Case Is < 0
@@ -550,31 +544,31 @@ Public Class S3500TEC
 	End Function
 	Private Function InternalExecuteThermoCommand(ByVal command As String, ByRef answer As String) As Boolean
 		_LastError.Clear()
-		Dim Answer0 As New System.Text.StringBuilder(MaxBufferSize)
+		Dim AnswerBuffer As New System.Text.StringBuilder(MaxBufferSize)
 		' Device 2 is the thermal unit. Unlike the embosser path, the command goes out as
 		' plain text and the answer is returned as is. Only the return value reports a failure
 		' here; LastError stays cleared.
-		Dim res As Integer = DLLPassThrough(2, command, Answer0, MaxBufferSize)
+		Dim res As Integer = DLLPassThrough(2, command, AnswerBuffer, MaxBufferSize)
 		Select Case res
 			Case 0
 				'OK
-				answer = Answer0.ToString
+				answer = AnswerBuffer.ToString
 				Return (_LastError.Succeeded)
 			Case 1
-				answer = Answer0.ToString
+				answer = AnswerBuffer.ToString
 				Return (False)
 			Case Else
-				answer = Answer0.ToString
+				answer = AnswerBuffer.ToString
 				Return (False)
 		End Select
 	End Function
 
 	Private Function GetDLLSensors(ByRef answer As String)
 		_LastError.Clear()
-		Dim Answer0 As New System.Text.StringBuilder(MaxBufferSize)
-		Dim res As Integer = Mch_GetSensors(Answer0, MaxBufferSize)
+		Dim AnswerBuffer As New System.Text.StringBuilder(MaxBufferSize)
+		Dim res As Integer = Mch_GetSensors(AnswerBuffer, MaxBufferSize)
 		' The two leading spaces are added even when the driver call fails.
-		answer = "  " + Answer0.ToString
+		answer = "  " + AnswerBuffer.ToString
 		Select Case res
 			Case 0
 				'OK
