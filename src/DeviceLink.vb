@@ -15,7 +15,7 @@ Public Class DeviceLink
     Private Shared TimeElapsed As Boolean = False 'used for timer functions
 
 
-#Region " MOSTRUCTURED "
+#Region " STRUCTURES "
     ''' <summary>
     ''' Error codes are negative so they never clash with the zero or positive byte counts that
     ''' SendMsg returns.
